@@ -9,61 +9,6 @@ Namespace ASP
 Partial Public Class pharmacystore_storeparameter_aspx
     Inherits Global.Store_StoreParameter
 
-    '''<summary>
-    '''cmbItemListingUnderGRNpur control.
-    '''</summary>
-    Protected WithEvents cmbItemListingUnderGRNpur As Global.System.Web.UI.HtmlControls.HtmlSelect
-
-    '''<summary>
-    '''txtPurchaseDays control.
-    '''</summary>
-    Protected WithEvents txtPurchaseDays As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''chkUpdateLastPurchaseInItemMaster2 control.
-    '''</summary>
-    Protected WithEvents chkUpdateLastPurchaseInItemMaster2 As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''cmbGRNNetAmountRoundTo control.
-    '''</summary>
-    Protected WithEvents cmbGRNNetAmountRoundTo As Global.System.Web.UI.HtmlControls.HtmlSelect
-
-    '''<summary>
-    '''chkShowItemBarcodeStickerQuantityNumbers2 control.
-    '''</summary>
-    Protected WithEvents chkShowItemBarcodeStickerQuantityNumbers2 As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''cmbDecimalPlacesForQuantity control.
-    '''</summary>
-    Protected WithEvents cmbDecimalPlacesForQuantity As Global.System.Web.UI.HtmlControls.HtmlSelect
-
-    '''<summary>
-    '''chkAllowEntryOfNonStockableItems control.
-    '''</summary>
-    Protected WithEvents chkAllowEntryOfNonStockableItems As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''txtGRNInvoiceGraceDate control.
-    '''</summary>
-    Protected WithEvents txtGRNInvoiceGraceDate As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''chkShowFreeQtyInformationOnLastPurchase control.
-    '''</summary>
-    Protected WithEvents chkShowFreeQtyInformationOnLastPurchase As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
-    '''<summary>
-    '''txtGRNPurchaseExpiryGraceDays control.
-    '''</summary>
-    Protected WithEvents txtGRNPurchaseExpiryGraceDays As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-    '''<summary>
-    '''chkstkupdn control.
-    '''</summary>
-    Protected WithEvents chkstkupdn As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control91() As ListItem
         Dim item As New ListItem()

@@ -36,11 +36,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim ctrl1 As Global.System.Web.UI.WebControls.ListItem
         ctrl1 = Me.__BuildControl__control34()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.WebControls.ListItem
         ctrl2 = Me.__BuildControl__control35()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
         __BuildControlcmbAutoRefresh = ctrl
     End Function
 
@@ -58,16 +58,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label12"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Auto Refresh</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlSelect
         ctrl2 = Me.__BuildControlcmbAutoRefresh()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control33 = ctrl
     End Function
 
@@ -105,16 +105,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        1."
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtPharmacyDrugLiscenceNo1()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control36 = ctrl
     End Function
 
@@ -188,16 +188,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label8"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Opening Stock Date</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtOpeningStockDate()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control39 = ctrl
     End Function
 
@@ -238,16 +238,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label11"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Cut Off Date</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtCutOffDate()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control40 = ctrl
     End Function
 
@@ -285,16 +285,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        2."
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtPharmacyDrugLiscenceNo2()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control41 = ctrl
     End Function
 
@@ -384,11 +384,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim ctrl1 As Global.System.Web.UI.WebControls.ListItem
         ctrl1 = Me.__BuildControl__control45()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.WebControls.ListItem
         ctrl2 = Me.__BuildControl__control46()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
         __BuildControlcmbBatchNoEntry = ctrl
     End Function
 
@@ -406,16 +406,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label9"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Batch No Entry</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlSelect
         ctrl2 = Me.__BuildControlcmbBatchNoEntry()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control44 = ctrl
     End Function
 
@@ -451,17 +451,17 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                       <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
         ctrl2 = Me.__BuildControlchkDefaultDateInFindwindow()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label49"" for=""chkDefaultDateIn" & _
             "Findwindow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Default Date in Find window</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control47 = ctrl
     End Function
 
@@ -499,16 +499,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        3."
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtPharmacyDrugLiscenceNo3()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control48 = ctrl
     End Function
 
@@ -582,16 +582,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label10"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Cess @</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtCess()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control51 = ctrl
     End Function
 
@@ -627,17 +627,17 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
         ctrl2 = Me.__BuildControlchkVendorEvaluationAutomatic()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label for=""chkVendorEvaluationAutom" & _
             "atic"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Vendor Evaluation Automatic</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control52 = ctrl
     End Function
 
@@ -675,16 +675,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        4."
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtPharmacyDrugLiscenceNo4()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control53 = ctrl
     End Function
 
@@ -805,19 +805,19 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim ctrl1 As Global.System.Web.UI.WebControls.ListItem
         ctrl1 = Me.__BuildControl__control57()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.WebControls.ListItem
         ctrl2 = Me.__BuildControl__control58()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.WebControls.ListItem
         ctrl3 = Me.__BuildControl__control59()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
 
         Dim ctrl4 As Global.System.Web.UI.WebControls.ListItem
         ctrl4 = Me.__BuildControl__control60()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl4)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl4)
         __BuildControlcmbDecimalPlaceForPurchaseRateAndMrp = ctrl
     End Function
 
@@ -835,16 +835,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label17"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Decimal Place for Purchase Rate & MRP</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlSelect
         ctrl2 = Me.__BuildControlcmbDecimalPlaceForPurchaseRateAndMrp()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control56 = ctrl
     End Function
 
@@ -882,16 +882,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label19"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Hospital TIN No</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtHospitalTINNo()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control61 = ctrl
     End Function
 
@@ -932,16 +932,16 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ctrl1 As Global.System.Web.UI.LiteralControl
         ctrl1 = New Global.System.Web.UI.LiteralControl
         ctrl1.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <label id=""Label18"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            Date</label><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl1)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl1)
 
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputText
         ctrl2 = Me.__BuildControltxtDate()
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl2)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl2)
 
         Dim ctrl3 As Global.System.Web.UI.LiteralControl
         ctrl3 = New Global.System.Web.UI.LiteralControl
         ctrl3.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "
-        Global.System.Web.UI.IParserAccessor(ctrl).AddParsedSubObject(ctrl3)
+        CType(ctrl, Global.System.Web.UI.IParserAccessor).AddParsedSubObject(ctrl3)
         __BuildControl__control62 = ctrl
     End Function
 

@@ -6,39 +6,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Partial Public Class pharmacystore_storeparameter_aspx
         Inherits Global.Store_StoreParameter
-
-        ''' <summary>
-        ''' Only elements marked runat="server" get a field here. The MRP select, the three radio
-        ''' groups and the import path textarea are plain HTML and have no server-side field. Their
-        ''' values must be read from the posted form or handled in script.
-        ''' </summary>
-        Protected WithEvents Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
-
-        Protected WithEvents scripmanager1 As Global.System.Web.UI.ScriptManager
-
-        Protected WithEvents txtPurchaseOrder As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtPurchase As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtDamage As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtPurchaseClaim As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtGRN As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtStoreIssue As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtPurchaseReturn As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtIndent As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents Table1 As Global.System.Web.UI.HtmlControls.HtmlTable
-
-        Protected WithEvents txtExpiryGraceDays As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents txtStoreExpiry As Global.System.Web.UI.HtmlControls.HtmlInputText
-
-        Protected WithEvents cmbBarcodeGeneration As Global.System.Web.UI.HtmlControls.HtmlSelect
+        Implements System.Web.SessionState.IRequiresSessionState
 
         ''' <summary>
         ''' Shared by every instance of the page, so the three fields are set at most once per
