@@ -8,13 +8,13 @@ set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 state=/tmp/pharmacystore
 url=http://127.0.0.1:8080/PharmacyStore/StoreParameter.aspx
-export MONO_IOMAP=all
 
 setup() {
   local need=""
   for p in mono-complete postgresql mono-fastcgi-server4 nginx-light; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
   done
+  command -v llvm-rc >/dev/null || need="$need llvm"
   if [ -n "$need" ]; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y $need
@@ -38,7 +38,7 @@ start() {
   fi
   pg pg_ctl -D "$state/pg" -l "$state/pg.log" -o "-p 5433 -h 127.0.0.1 -k $state" -w start >/dev/null
   if pg createdb -h 127.0.0.1 -p 5433 pharmacystore 2>/dev/null; then
-    psql -q -h 127.0.0.1 -p 5433 -U postgres -d pharmacystore -v ON_ERROR_STOP=1 -f "$here/src/App_Data/PharmacyStore.sql"
+    PGOPTIONS=--client-min-messages=warning psql -q -h 127.0.0.1 -p 5433 -U postgres -d pharmacystore -v ON_ERROR_STOP=1 -f "$here/src/App_Data/PharmacyStore.sql"
   fi
   fastcgi-mono-server4 --applications=/:"$here/src" --socket=tcp:127.0.0.1:9010 \
     --logfile="$state/fastcgi.log" >"$state/fastcgi.out" 2>&1 &
@@ -53,6 +53,9 @@ http {
   server {
     listen 127.0.0.1:8080;
     root $here/src;
+    location / { return 404; }
+    location /Script/ {}
+    location /Img/ {}
     location ~ \.(aspx|axd)\$ {
       include /etc/nginx/fastcgi_params;
       fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
@@ -71,7 +74,7 @@ CONF
 }
 
 stop() {
-  [ -f "$state/nginx.pid" ] && nginx -c "$state/nginx.conf" -p "$state" -s quit || true
+  [ -f "$state/nginx.pid" ] && nginx -c "$state/nginx.conf" -p "$state" -s quit 2>/dev/null || true
   [ -f "$state/fastcgi.pid" ] && kill "$(cat "$state/fastcgi.pid")" 2>/dev/null || true
   rm -f "$state/fastcgi.pid"
   [ -f "$state/pg/postmaster.pid" ] && pg pg_ctl -D "$state/pg" -m fast -w stop >/dev/null || true
