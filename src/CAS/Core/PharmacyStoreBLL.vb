@@ -120,7 +120,7 @@ Namespace Cylaza.Mediware.CAS.Core
         Private Function Fill(ByVal sql As String, Optional ByVal hoCode As String = Nothing) As DataTable
             Dim dt As New DataTable
             Using con As NpgsqlConnection = Connect(), adapter As New NpgsqlDataAdapter(sql, con)
-                adapter.SelectCommand.Parameters.AddWithValue("hoCode", If(hoCode, ""))
+                If hoCode IsNot Nothing Then adapter.SelectCommand.Parameters.AddWithValue("hoCode", hoCode)
                 adapter.Fill(dt)
             End Using
             Return dt
