@@ -25,6 +25,17 @@ setup() {
     cp "$tmp/package/dist/jquery.min.js" "$here/src/Script/jquery.js"
     rm -rf "$tmp"
   fi
+  local ui=$here/src/jqueryui
+  if [ ! -f "$ui/jquery-ui-1.8.20.min.js" ]; then
+    local tmp; tmp=$(mktemp -d)
+    (cd "$tmp" && npm pack jquery-ui-dist@1.13.3 jquery-ui-themes@1.12.0 >/dev/null && mkdir dist themes &&
+      tar xzf jquery-ui-dist-1.13.3.tgz -C dist && tar xzf jquery-ui-themes-1.12.0.tgz -C themes)
+    mkdir -p "$ui/css/cupertino"
+    cp "$tmp/dist/package/jquery-ui.min.js" "$ui/jquery-ui-1.8.20.min.js"
+    cp "$tmp/themes/package/themes/cupertino/jquery-ui.min.css" "$ui/css/cupertino/jquery-ui-1.10.0.custom.css"
+    cp -r "$tmp/themes/package/themes/cupertino/images" "$ui/css/cupertino/"
+    rm -rf "$tmp"
+  fi
   dotnet build "$here/src/App.vbproj" -nologo -v q
 }
 
@@ -56,6 +67,7 @@ http {
     location / { return 404; }
     location /Script/ {}
     location /Img/ {}
+    location /jqueryui/ {}
     location ~ \.(aspx|axd)\$ {
       include /etc/nginx/fastcgi_params;
       fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;

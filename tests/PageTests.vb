@@ -164,6 +164,19 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub DateBoxesCalendarIsServedWhereTheHeadNamesIt()
+        Assert.Contains("onfocus=""javascript:NewCal(&#39;txtOpeningStockDate&#39;", _page.Html)
+        Dim http As New Net.Http.HttpClient
+        Dim script As String = Text.RegularExpressions.Regex.Match(_page.Html, "src=""([^""]*/jquery-ui-[^""]*)""").Groups(1).Value
+        Dim theme As String = Text.RegularExpressions.Regex.Match(_page.Html, "href=""([^""]*/jquery-ui-[^""]*)""").Groups(1).Value
+        Assert.Contains(".datepicker", http.GetStringAsync(New Uri(New Uri(PageClient.Url), script)).Result)
+        Dim css As String = http.GetStringAsync(New Uri(New Uri(PageClient.Url), theme)).Result
+        Dim image As String = Text.RegularExpressions.Regex.Match(css, "url\(""?(images/[^"")]*)").Groups(1).Value
+        Assert.True(http.GetAsync(New Uri(New Uri(New Uri(PageClient.Url), theme), image)).Result.IsSuccessStatusCode, image)
+        Assert.Contains("function NewCal(", http.GetStringAsync(New Uri(New Uri(PageClient.Url), "../Script/Common.js")).Result)
+    End Sub
+
+    <Fact>
     Public Sub EmptyStoreCounterAsksForOne()
         Dim config As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "web.config")
         Dim original As String = File.ReadAllText(config)

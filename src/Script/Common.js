@@ -22,3 +22,8 @@ function numOnly(e) {
 function CheckApostrophe(e) {
     return (e.which || e.keyCode) !== 39;
 }
+
+// Opens jQuery UI's calendar on the date box; the picked date is written as dd/mm/yyyy.
+function NewCal(id, format) {
+    $('#' + id).datepicker({ dateFormat: 'dd/mm/yy' }).datepicker('show');
+}
