@@ -19,21 +19,17 @@ setup() {
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y $need
   fi
-  if [ ! -f "$here/src/Script/jquery.js" ]; then
-    local tmp; tmp=$(mktemp -d)
-    (cd "$tmp" && npm pack jquery@3.7.1 >/dev/null && tar xzf jquery-3.7.1.tgz package/dist/jquery.min.js)
-    cp "$tmp/package/dist/jquery.min.js" "$here/src/Script/jquery.js"
-    rm -rf "$tmp"
-  fi
+  # jQuery and jQuery UI with its cupertino theme, from the npm registry, at the paths the page's head names.
   local ui=$here/src/jqueryui
-  if [ ! -f "$ui/jquery-ui-1.8.20.min.js" ]; then
+  if [ ! -f "$here/src/Script/jquery.js" ] || [ ! -f "$ui/jquery-ui-1.8.20.min.js" ]; then
     local tmp; tmp=$(mktemp -d)
-    (cd "$tmp" && npm pack jquery-ui-dist@1.13.3 jquery-ui-themes@1.12.0 >/dev/null && mkdir dist themes &&
-      tar xzf jquery-ui-dist-1.13.3.tgz -C dist && tar xzf jquery-ui-themes-1.12.0.tgz -C themes)
+    (cd "$tmp" && npm pack jquery@3.7.1 jquery-ui-dist@1.13.3 jquery-ui-themes@1.12.0 >/dev/null &&
+      for p in *.tgz; do mkdir "${p%.tgz}" && tar xzf "$p" -C "${p%.tgz}"; done)
     mkdir -p "$ui/css/cupertino"
-    cp "$tmp/dist/package/jquery-ui.min.js" "$ui/jquery-ui-1.8.20.min.js"
-    cp "$tmp/themes/package/themes/cupertino/jquery-ui.min.css" "$ui/css/cupertino/jquery-ui-1.10.0.custom.css"
-    cp -r "$tmp/themes/package/themes/cupertino/images" "$ui/css/cupertino/"
+    cp "$tmp/jquery-3.7.1/package/dist/jquery.min.js" "$here/src/Script/jquery.js"
+    cp "$tmp/jquery-ui-dist-1.13.3/package/jquery-ui.min.js" "$ui/jquery-ui-1.8.20.min.js"
+    cp "$tmp/jquery-ui-themes-1.12.0/package/themes/cupertino/jquery-ui.min.css" "$ui/css/cupertino/jquery-ui-1.10.0.custom.css"
+    cp -r "$tmp/jquery-ui-themes-1.12.0/package/themes/cupertino/images" "$ui/css/cupertino/"
     rm -rf "$tmp"
   fi
   dotnet build "$here/src/App.vbproj" -nologo -v q

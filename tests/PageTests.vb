@@ -1,5 +1,7 @@
 Imports System.Globalization
 Imports System.IO
+Imports System.Net.Http
+Imports System.Text.RegularExpressions
 Imports System.Threading
 Imports Xunit
 
@@ -166,14 +168,14 @@ Public Class PageTests
     <Fact>
     Public Sub DateBoxesCalendarIsServedWhereTheHeadNamesIt()
         Assert.Contains("onfocus=""javascript:NewCal(&#39;txtOpeningStockDate&#39;", _page.Html)
-        Dim http As New Net.Http.HttpClient
-        Dim script As String = Text.RegularExpressions.Regex.Match(_page.Html, "src=""([^""]*/jquery-ui-[^""]*)""").Groups(1).Value
-        Dim theme As String = Text.RegularExpressions.Regex.Match(_page.Html, "href=""([^""]*/jquery-ui-[^""]*)""").Groups(1).Value
-        Assert.Contains(".datepicker", http.GetStringAsync(New Uri(New Uri(PageClient.Url), script)).Result)
-        Dim css As String = http.GetStringAsync(New Uri(New Uri(PageClient.Url), theme)).Result
-        Dim image As String = Text.RegularExpressions.Regex.Match(css, "url\(""?(images/[^"")]*)").Groups(1).Value
-        Assert.True(http.GetAsync(New Uri(New Uri(New Uri(PageClient.Url), theme), image)).Result.IsSuccessStatusCode, image)
-        Assert.Contains("function NewCal(", http.GetStringAsync(New Uri(New Uri(PageClient.Url), "../Script/Common.js")).Result)
+        Dim http As New HttpClient
+        Dim site As New Uri(PageClient.Url)
+        Dim script As New Uri(site, Regex.Match(_page.Html, "src=""([^""]*/jquery-ui-[^""]*)""").Groups(1).Value)
+        Dim theme As New Uri(site, Regex.Match(_page.Html, "href=""([^""]*/jquery-ui-[^""]*)""").Groups(1).Value)
+        Assert.Contains(".datepicker", http.GetStringAsync(script).Result)
+        Dim image As String = Regex.Match(http.GetStringAsync(theme).Result, "url\(""?(images/[^"")]*)").Groups(1).Value
+        Assert.True(http.GetAsync(New Uri(theme, image)).Result.IsSuccessStatusCode, image)
+        Assert.Contains("function NewCal(", http.GetStringAsync(New Uri(site, "../Script/Common.js")).Result)
     End Sub
 
     <Fact>
