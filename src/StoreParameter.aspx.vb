@@ -526,7 +526,7 @@ Partial Class Store_StoreParameter
             If SavePOParameter Then
                 _genFun.RunScript(Me, "ShowError('Info','Data Saved Successfully ');", False)
             Else
-                _genFun.RunScript(Me, "ShowError('Error','Error On Saving GRN Parameters');", False)
+                _genFun.RunScript(Me, "ShowError('Error','Error On Saving Purchase order Parameters');", False)
             End If
         Catch ex As Exception
             _genFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message _
@@ -790,7 +790,7 @@ Partial Class Store_StoreParameter
                         LoadMultiLevelUserMapping()
                         btnsetfocus.Focus()
                     Else
-                        _genFun.RunScript(Me, "ShowError('Error','Error On Saving Reorder Level Parameters');", False)
+                        _genFun.RunScript(Me, "ShowError('Error','Unable to delete user level mapping');", False)
                         btnsetfocus.Focus()
                     End If
             End Select
@@ -867,7 +867,7 @@ Partial Class Store_StoreParameter
                 ddlUSerGroup.SelectedIndex = 0
                 btnsetfocus.Focus()
             Else
-                _genFun.RunScript(Me, "ShowError('Error','Error On Saving Reorder Level Parameters');", False)
+                _genFun.RunScript(Me, "ShowError('Error','Error On Saving User Level Approval');", False)
                 btnsetfocus.Focus()
             End If
         Catch ex As Exception
@@ -894,10 +894,10 @@ Partial Class Store_StoreParameter
     End Sub
 
     ''' <summary>
-    ''' Only visibility changes here. The mapping list is bound in LoadParameters and after a
-    ''' mapping is added or deleted.
+    ''' Switching to "Y" binds the mapping list, as LoadParameters does, before the section is shown.
     ''' </summary>
     Protected Sub cmbReqapproval_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbReqapproval.SelectedIndexChanged
+        If cmbReqapproval.SelectedValue = "Y" Then LoadMultiLevelUserMapping()
         dispDiv()
     End Sub
 End Class

@@ -137,7 +137,12 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub EitherOfTheMirroredCheckboxesSavesY()
+    Public Sub MirroredCheckboxesHaveTheirClickHandlersAndEitherSavesY()
+        Dim handlers As MatchCollection = Regex.Matches(_page.Html, "onclick=""return (\w+)\(\)""")
+        Assert.Equal(4, handlers.Count)
+        For Each handler As Match In handlers
+            Assert.Contains("function " & handler.Groups(1).Value & "()", _page.Html)
+        Next
         _page.Post("chkUpdateLastPurchaseInItemMaster1", "on", "chkUpdateLastPurchaseInItemMaster2", Nothing,
                    "chkShowItemBarcodeStickerQuantityNumbers1", Nothing, "chkShowItemBarcodeStickerQuantityNumbers2", "on", "btnSaveGrn", "Save")
         Assert.Equal("Y", Store("PSC_UPDATE_GRNRATE"))
@@ -156,13 +161,24 @@ Public Class PageTests
         Assert.Equal("H01PSPHARMSS", Mappings())
     End Sub
 
+    <Theory>
+    <InlineData("DELETE FROM STORE_PARAMETER", "Error: Error On Saving Purchase order Parameters", "btnSavePO", "Save")>
+    <InlineData("DELETE FROM UGSRAPRLEVEL", "Error: Unable to delete user level mapping", "rptMapInfo$ctl01$imgDelete.x", "1", "rptMapInfo$ctl01$imgDelete.y", "1")>
+    Public Sub RowGoneSinceOpenFailsNamingWhatFailed(ByVal sql As String, ByVal message As String, ParamArray press As String())
+        Database.Execute(sql)
+        _page.Post(press)
+        Assert.Equal(message, _page.Message)
+    End Sub
+
     <Fact>
-    Public Sub ApprovalNHidesTheMappingSectionOnOpen()
+    Public Sub ApprovalNHidesTheMappingSectionOnOpenAndSwitchingToYListsTheMappings()
         Database.Execute("UPDATE STORE_PARAMETER SET PSC_SR_APPRVLREQ = 'N'")
         Dim page As New PageClient
         page.Open()
         Assert.DoesNotContain("id=""OthersParam""", page.Html)
         Assert.Contains("id=""divstorereq"" class=""style5""", page.Html)
+        page.Post("cmbReqapproval", "Y", "__EVENTTARGET", "cmbReqapproval")
+        Assert.Equal("PHARM", page.Fields()("rptMapInfo$ctl01$hdnusrgrp"))
     End Sub
 
     <Fact>
