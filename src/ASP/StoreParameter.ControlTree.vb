@@ -16,7 +16,6 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnSaveReorderLevel() As Button
-        Dim result As Button
         Dim button As Button = New Button()
         btnSaveReorderLevel = button
         button.TemplateControl = Me
@@ -24,8 +23,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         button.ID = "btnSaveReorderLevel"
         button.Text = "Save"
         button.CssClass = "NewButton SaveButton"
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
@@ -146,18 +144,15 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlUpdParameter() As UpdatePanel
-        Dim result As UpdatePanel
         Dim panel As UpdatePanel = New UpdatePanel()
         UpdParameter = panel
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control8))
         panel.ID = "UpdParameter"
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlform1() As HtmlForm
-        Dim result As HtmlForm
         Dim form As HtmlForm = New HtmlForm()
         form1 = form
         form.ID = "form1"
@@ -171,8 +166,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         ctrlUpdParameter = __BuildControlUpdParameter()
         parser.AddParsedSubObject(ctrlUpdParameter)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    " & vbCrLf & vbCrLf & "    "))
-        result = form
-        Return result
+        Return form
     End Function
 
     <DebuggerNonUserCode()>
@@ -201,8 +195,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Public Overrides Function GetTypeHashCode() As Integer
-        Dim result As Integer = -385575624
-        Return result
+        Return -385575624
     End Function
 
     <DebuggerNonUserCode()>

@@ -17,19 +17,15 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control123() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control124(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control128() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -40,21 +36,17 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control126() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control127(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control131() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                       <b>Payment Type</b> " & vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -65,40 +57,33 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control129() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control130(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkCash() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim checkBox As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkCash = checkBox
         CType(checkBox, IAttributeAccessor).SetAttribute("type", "checkbox")
         checkBox.ID = "chkCash"
         CType(checkBox, IAttributeAccessor).SetAttribute("data-info", "List payment type cash in GRN")
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkCredit() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim checkBox As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkCredit = checkBox
         CType(checkBox, IAttributeAccessor).SetAttribute("type", "checkbox")
         checkBox.ID = "chkCredit"
         CType(checkBox, IAttributeAccessor).SetAttribute("data-info", "List payment type credit in GRN")
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control134() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         Dim cashCheckBox, creditCheckBox As HtmlInputCheckBox
         Dim parser As IParserAccessor = cell
@@ -109,8 +94,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         creditCheckBox = __BuildControlchkCredit()
         parser.AddParsedSubObject(creditCheckBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label31"" for=""chkCredit"">" & vbCrLf & "                                            Credit</label>" & vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -121,16 +105,13 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control132() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control133(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtGRNFooterNote() As HtmlInputText
-        Dim result As HtmlInputText
         Dim textBox As HtmlInputText = New HtmlInputText()
         txtGRNFooterNote = textBox
         CType(textBox, IAttributeAccessor).SetAttribute("type", "text")
@@ -139,13 +120,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         CType(textBox, IAttributeAccessor).SetAttribute("style", "width: 90%;")
         CType(textBox, IAttributeAccessor).SetAttribute("onkeypress", "return CheckApostrophe(event);")
         CType(textBox, IAttributeAccessor).SetAttribute("data-info", "Purchase bill footer")
-        result = textBox
-        Return result
+        Return textBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control137() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         CType(cell, IAttributeAccessor).SetAttribute("style", "padding-bottom: 15px;")
         Dim footerTextBox As HtmlInputText
@@ -154,8 +133,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         footerTextBox = __BuildControltxtGRNFooterNote()
         parser.AddParsedSubObject(footerTextBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -166,12 +144,10 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control135() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         CType(row, IAttributeAccessor).SetAttribute("style", "display:none;")
         __BuildControl__control136(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
@@ -203,40 +179,33 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTable6() As HtmlTable
-        Dim result As HtmlTable
         Dim table As HtmlTable = New HtmlTable()
         Table6 = table
         table.TemplateControl = Me
         table.ID = "Table6"
         table.Width = "100%"
         __BuildControl__control79(table.Rows)
-        result = table
-        Return result
+        Return table
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control138() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Y"
         item.Text = "Yes"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control139() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "N"
         item.Text = "No"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbGSTInPurchase() As HtmlSelect
-        Dim result As HtmlSelect
         Dim selectBox As HtmlSelect = New HtmlSelect()
         cmbGSTInPurchase = selectBox
         selectBox.TemplateControl = Me
@@ -250,13 +219,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(yesItem)
         noItem = __BuildControl__control139()
         parser.AddParsedSubObject(noItem)
-        result = selectBox
-        Return result
+        Return selectBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnSaveGrn() As Button
-        Dim result As Button
         Dim saveButton As Button = New Button()
         btnSaveGrn = saveButton
         saveButton.TemplateControl = Me
@@ -264,33 +231,27 @@ Partial Public Class pharmacystore_storeparameter_aspx
         saveButton.ID = "btnSaveGrn"
         saveButton.Text = "Save"
         saveButton.CssClass = "NewButton SaveButton"
-        result = saveButton
-        Return result
+        Return saveButton
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control144() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Y"
         item.Text = "Yes"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control145() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "N"
         item.Text = "No"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbPOReqAuthorization() As HtmlSelect
-        Dim result As HtmlSelect
         Dim selectBox As HtmlSelect = New HtmlSelect()
         cmbPOReqAuthorization = selectBox
         CType(selectBox, IAttributeAccessor).SetAttribute("class", "YesNo")
@@ -302,13 +263,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(yesItem)
         noItem = __BuildControl__control145()
         parser.AddParsedSubObject(noItem)
-        result = selectBox
-        Return result
+        Return selectBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control143() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.Width = "33%"
         Dim authorizationSelect As HtmlSelect
@@ -317,25 +276,21 @@ Partial Public Class pharmacystore_storeparameter_aspx
         authorizationSelect = __BuildControlcmbPOReqAuthorization()
         parser.AddParsedSubObject(authorizationSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkPurchaseOrderApproval() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim checkBox As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkPurchaseOrderApproval = checkBox
         CType(checkBox, IAttributeAccessor).SetAttribute("type", "checkbox")
         checkBox.ID = "chkPurchaseOrderApproval"
         CType(checkBox, IAttributeAccessor).SetAttribute("data-info", "Approval for purchase order.")
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control146() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.Width = "33%"
         Dim approvalCheckBox As HtmlInputCheckBox
@@ -344,33 +299,27 @@ Partial Public Class pharmacystore_storeparameter_aspx
         approvalCheckBox = __BuildControlchkPurchaseOrderApproval()
         parser.AddParsedSubObject(approvalCheckBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label39"" for=""chkPurchaseOrderApproval"">" & vbCrLf & "                                            Purchase Order Approval</label>" & vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control148() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "S"
         item.Text = "Supplier Wise"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control149() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "B"
         item.Text = "Supplier & Manufacturer Wise"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbPOGeneration() As HtmlSelect
-        Dim result As HtmlSelect
         Dim selectBox As HtmlSelect = New HtmlSelect()
         cmbPOGeneration = selectBox
         selectBox.ID = "cmbPOGeneration"
@@ -381,13 +330,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(supplierItem)
         bothItem = __BuildControl__control149()
         parser.AddParsedSubObject(bothItem)
-        result = selectBox
-        Return result
+        Return selectBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control147() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         Dim generationSelect As HtmlSelect
         Dim parser As IParserAccessor = cell
@@ -395,8 +342,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         generationSelect = __BuildControlcmbPOGeneration()
         parser.AddParsedSubObject(generationSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -411,36 +357,29 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control141() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control142(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control153() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Y"
         item.Text = "Yes"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control154() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "N"
         item.Text = "No"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbPOBulkGeneration() As HtmlSelect
-        Dim result As HtmlSelect
         Dim selectBox As HtmlSelect = New HtmlSelect()
         cmbPOBulkGeneration = selectBox
         CType(selectBox, IAttributeAccessor).SetAttribute("class", "YesNo")
@@ -452,13 +391,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(yesItem)
         noItem = __BuildControl__control154()
         parser.AddParsedSubObject(noItem)
-        result = selectBox
-        Return result
+        Return selectBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control152() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.Width = "33%"
         Dim bulkSelect As HtmlSelect
@@ -467,25 +404,21 @@ Partial Public Class pharmacystore_storeparameter_aspx
         bulkSelect = __BuildControlcmbPOBulkGeneration()
         parser.AddParsedSubObject(bulkSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkPOQtyValidationinGRN() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim checkBox As HtmlInputCheckBox = New HtmlInputCheckBox()
         chkPOQtyValidationinGRN = checkBox
         CType(checkBox, IAttributeAccessor).SetAttribute("type", "checkbox")
         checkBox.ID = "chkPOQtyValidationinGRN"
         CType(checkBox, IAttributeAccessor).SetAttribute("data-info", "Purchase order qty checking in GRN.qty must be less than or equal to PO qty.")
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control155() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.Width = "33%"
         Dim validationCheckBox As HtmlInputCheckBox
@@ -494,13 +427,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         validationCheckBox = __BuildControlchkPOQtyValidationinGRN()
         parser.AddParsedSubObject(validationCheckBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label42"" for=""chkPOQtyValidationinGRN"">" & vbCrLf & "                                            Purchase Order Quantity Validation in GRN</label>" & vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtPOValidityDays() As HtmlInputText
-        Dim result As HtmlInputText
         Dim textBox As HtmlInputText = New HtmlInputText()
         txtPOValidityDays = textBox
         CType(textBox, IAttributeAccessor).SetAttribute("type", "text")
@@ -508,13 +439,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         CType(textBox, IAttributeAccessor).SetAttribute("onkeypress", "return numOnly(event);")
         textBox.ID = "txtPOValidityDays"
         CType(textBox, IAttributeAccessor).SetAttribute("style", "width: 50px;")
-        result = textBox
-        Return result
+        Return textBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control156() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         Dim validityTextBox As HtmlInputText
         Dim parser As IParserAccessor = cell
@@ -522,8 +451,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         validityTextBox = __BuildControltxtPOValidityDays()
         parser.AddParsedSubObject(validityTextBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -538,45 +466,36 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control150() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control151(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control160() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "S"
         item.Text = "Party Wise"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control161() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "M"
         item.Text = "Manufacturer Wise"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control162() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = ""
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbReorderLevelWiseItemListingInPO() As HtmlSelect
-        Dim result As HtmlSelect
         Dim selectBox As HtmlSelect = New HtmlSelect()
         cmbReorderLevelWiseItemListingInPO = selectBox
         selectBox.ID = "cmbReorderLevelWiseItemListingInPO"
@@ -589,13 +508,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(manufacturerItem)
         emptyItem = __BuildControl__control162()
         parser.AddParsedSubObject(emptyItem)
-        result = selectBox
-        Return result
+        Return selectBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control159() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         Dim reorderSelect As HtmlSelect
         Dim parser As IParserAccessor = cell
@@ -603,8 +520,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         reorderSelect = __BuildControlcmbReorderLevelWiseItemListingInPO()
         parser.AddParsedSubObject(reorderSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 End Class
 End Namespace

@@ -15,31 +15,26 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTable8() As HtmlTable
-        Dim result As HtmlTable
         Dim table As New HtmlTable()
         Table8 = table
         table.TemplateControl = Me
         table.ID = "Table8"
         table.Width = "100%"
         __BuildControl__control188(table.Rows)
-        result = table
-        Return result
+        Return table
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control193() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "N"
         item.Selected = True
         item.Text = "Supplier Wise"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbQuotationPreparation() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As New HtmlSelect()
         cmbQuotationPreparation = sel
         sel.TemplateControl = Me
@@ -50,34 +45,28 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim firstItem As ListItem = __BuildControl__control193()
         Dim parser As IParserAccessor = sel
         parser.AddParsedSubObject(firstItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control194() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "Y"
         item.Text = "Yes"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control195() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Selected = True
         item.Value = "N"
         item.Text = "No"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbQuotationLinkingBasedOffer() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As New HtmlSelect()
         cmbQuotationLinkingBasedOffer = sel
         sel.TemplateControl = Me
@@ -91,13 +80,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(firstItem)
         secondItem = __BuildControl__control195()
         parser.AddParsedSubObject(secondItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnSaveIndentVsQuotation() As Button
-        Dim result As Button
         Dim btn As New Button()
         btnSaveIndentVsQuotation = btn
         btn.TemplateControl = Me
@@ -105,37 +92,31 @@ Partial Public Class pharmacystore_storeparameter_aspx
         btn.ID = "btnSaveIndentVsQuotation"
         btn.Text = "Save"
         btn.CssClass = "NewButton SaveButton"
-        result = btn
-        Return result
+        Return btn
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnrefresh() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim btn As New HtmlInputButton()
         btnrefresh = btn
         CType(btn, IAttributeAccessor).SetAttribute("type", "button")
         btn.ID = "btnrefresh"
         CType(btn, IAttributeAccessor).SetAttribute("style", "display: none;")
-        result = btn
-        Return result
+        Return btn
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlchkListHighPriorityRequisitions() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim chk As New HtmlInputCheckBox()
         chkListHighPriorityRequisitions = chk
         CType(chk, IAttributeAccessor).SetAttribute("type", "checkbox")
         chk.ID = "chkListHighPriorityRequisitions"
         CType(chk, IAttributeAccessor).SetAttribute("data-info", "Showing alert of high priority requisition list repeatedly.")
-        result = chk
-        Return result
+        Return chk
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control199() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         Dim chk As HtmlInputCheckBox
         Dim parser As IParserAccessor = cell
@@ -143,33 +124,27 @@ Partial Public Class pharmacystore_storeparameter_aspx
         chk = __BuildControlchkListHighPriorityRequisitions()
         parser.AddParsedSubObject(chk)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label47"" for=""chkListHighPriorityRequisitions"">" & vbCrLf & "                                            List High Priority Requisitions</label>" & vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control201() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "Y"
         item.Text = "Yes"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control202() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "N"
         item.Text = "No"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbRequestAllowfromIndentOrNursingStation() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As New HtmlSelect()
         cmbRequestAllowfromIndentOrNursingStation = sel
         sel.ID = "cmbRequestAllowfromIndentOrNursingStation"
@@ -180,13 +155,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(firstItem)
         secondItem = __BuildControl__control202()
         parser.AddParsedSubObject(secondItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control200() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         Dim sel As HtmlSelect
         Dim parser As IParserAccessor = cell
@@ -194,33 +167,27 @@ Partial Public Class pharmacystore_storeparameter_aspx
         sel = __BuildControlcmbRequestAllowfromIndentOrNursingStation()
         parser.AddParsedSubObject(sel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control204() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "Y"
         item.Text = "Yes"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control205() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Value = "N"
         item.Text = "No"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbShowPurchaseRateInRequisition() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As New HtmlSelect()
         cmbShowPurchaseRateInRequisition = sel
         sel.ID = "cmbShowPurchaseRateInRequisition"
@@ -230,13 +197,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         parser.AddParsedSubObject(firstItem)
         secondItem = __BuildControl__control205()
         parser.AddParsedSubObject(secondItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control203() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         Dim sel As HtmlSelect
         Dim parser As IParserAccessor = cell
@@ -244,8 +209,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         sel = __BuildControlcmbShowPurchaseRateInRequisition()
         parser.AddParsedSubObject(sel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -260,41 +224,33 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control197() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As New HtmlTableRow()
         __BuildControl__control198(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control210() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Text = "--Select--"
         item.Value = "0"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control211() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Text = "Yes"
         item.Value = "Y"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control212() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Text = "No"
         item.Value = "N"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
@@ -309,7 +265,6 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbReqapproval() As DropDownList
-        Dim result As DropDownList
         Dim ddl As New DropDownList()
         cmbReqapproval = ddl
         ddl.ApplyStyleSheetSkin(Me)
@@ -317,13 +272,11 @@ Partial Public Class pharmacystore_storeparameter_aspx
         ddl.ID = "cmbReqapproval"
         ddl.AutoPostBack = True
         __BuildControl__control209(ddl.Items)
-        result = ddl
-        Return result
+        Return ddl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control208() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         Dim ddl As DropDownList
         Dim parser As IParserAccessor = cell
@@ -331,8 +284,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         ddl = __BuildControlcmbReqapproval()
         parser.AddParsedSubObject(ddl)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -343,11 +295,9 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control206() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As New HtmlTableRow()
         __BuildControl__control207(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
@@ -360,116 +310,96 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTable9() As HtmlTable
-        Dim result As HtmlTable
         Dim table As New HtmlTable()
         Table9 = table
         table.ID = "Table9"
         table.Width = "100%"
         __BuildControl__control196(table.Rows)
-        result = table
-        Return result
+        Return table
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlddlHospital() As DropDownList
-        Dim result As DropDownList
         Dim ddl As New DropDownList()
         ddlHospital = ddl
         ddl.ApplyStyleSheetSkin(Me)
         CType(ddl, IAttributeAccessor).SetAttribute("Style", "width: 325px;")
         ddl.ID = "ddlHospital"
-        result = ddl
-        Return result
+        Return ddl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnhosp() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hdnhosp = hidden
         hidden.ID = "hdnhosp"
         hidden.Value = ""
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlHidden4() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         Hidden4 = hidden
         hidden.ID = "Hidden4"
         hidden.Value = ""
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlddlUSerGroup() As DropDownList
-        Dim result As DropDownList
         Dim ddl As New DropDownList()
         ddlUSerGroup = ddl
         ddl.ApplyStyleSheetSkin(Me)
         CType(ddl, IAttributeAccessor).SetAttribute("Style", "width: 325px;")
         ddl.ID = "ddlUSerGroup"
-        result = ddl
-        Return result
+        Return ddl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidEditNSKey() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidEditNSKey = hidden
         hidden.ID = "hidEditNSKey"
         hidden.Value = ""
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidEditOutlet() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidEditOutlet = hidden
         hidden.ID = "hidEditOutlet"
         hidden.Value = ""
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control214() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Text = "--Select--"
         item.Value = "0"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control215() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Text = "Store to store request"
         item.Value = "SS"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control216() As ListItem
-        Dim result As ListItem
         Dim item As New ListItem()
         item.Text = "Outlet to store request"
         item.Value = "OS"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
@@ -484,20 +414,17 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlddllvlapprvl() As DropDownList
-        Dim result As DropDownList
         Dim ddl As New DropDownList()
         ddllvlapprvl = ddl
         ddl.ApplyStyleSheetSkin(Me)
         CType(ddl, IAttributeAccessor).SetAttribute("Style", "width: 325px;")
         ddl.ID = "ddllvlapprvl"
         __BuildControl__control213(ddl.Items)
-        result = ddl
-        Return result
+        Return ddl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlimgsaveApprl() As ImageButton
-        Dim result As ImageButton
         Dim btn As New ImageButton()
         imgsaveApprl = btn
         btn.ApplyStyleSheetSkin(Me)
@@ -507,8 +434,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         btn.ImageUrl = "../Img/add_fd.png"
         btn.ToolTip = "Add New"
         btn.CommandName = "DeleteRow"
-        result = btn
-        Return result
+        Return btn
     End Function
 
     <DebuggerNonUserCode()>
@@ -519,14 +445,12 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control219() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As New DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                            <tr class="""">" & vbCrLf & "                                                <td style=""text-align: right; width: 10%; padding-right: 5%;"">" & vbCrLf & "                                                    ")
         literal.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control219
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control219(ByVal sender As Object, ByVal e As EventArgs)
@@ -538,14 +462,12 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control220() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidden.TemplateControl = Me
         hidden.ID = "hdnslno"
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control220
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control220(ByVal sender As Object, ByVal e As EventArgs)
@@ -557,14 +479,12 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control221() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As New DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                                </td>" & vbCrLf & "                                                <td style=""text-align: left; width: 15%;"">" & vbCrLf & "                                                    ")
         literal.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control221
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control221(ByVal sender As Object, ByVal e As EventArgs)
@@ -579,14 +499,12 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control222() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidden.TemplateControl = Me
         hidden.ID = "hidHosptl"
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control222
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control222(ByVal sender As Object, ByVal e As EventArgs)
@@ -600,14 +518,12 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control223() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidden.TemplateControl = Me
         hidden.ID = "hdnModule"
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control223
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control223(ByVal sender As Object, ByVal e As EventArgs)
