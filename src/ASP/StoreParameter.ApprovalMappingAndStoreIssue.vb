@@ -120,7 +120,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim __ctrl7 As System.Web.UI.DataBoundLiteralControl
         Dim hdnapprvl As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl9 As System.Web.UI.DataBoundLiteralControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
         __ctrl2 = Me.__BuildControl__control220
@@ -149,7 +149,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Sub __BuildControl__control229(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </table>"))
     End Sub
@@ -199,7 +199,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim ddllvlapprvl As System.Web.UI.WebControls.DropDownList
         Dim imgsaveApprl As System.Web.UI.WebControls.ImageButton
         Dim rptMapInfo As System.Web.UI.WebControls.Repeater
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(12572, 705, True))
         ddlHospital = Me.__BuildControlddlHospital
@@ -249,7 +249,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         Dim btnrefresh As System.Web.UI.HtmlControls.HtmlInputButton
         Dim Table9 As System.Web.UI.HtmlControls.HtmlTable
         Dim OthersParam As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
         btnrefresh = Me.__BuildControlbtnrefresh
@@ -296,7 +296,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim __item234 As System.Web.UI.WebControls.ListItem = Me.__BuildControl__control234
         Dim __item235 As System.Web.UI.WebControls.ListItem
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__item234)
         __item235 = Me.__BuildControl__control235
@@ -310,7 +310,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         Dim cmbFullIssue As System.Web.UI.HtmlControls.HtmlSelect
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Full Issue<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         cmbFullIssue = Me.__BuildControlcmbFullIssue
@@ -349,7 +349,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim __item237 As System.Web.UI.WebControls.ListItem = Me.__BuildControl__control237
         Dim __item238 As System.Web.UI.WebControls.ListItem
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__item237)
         __item238 = Me.__BuildControl__control238
@@ -363,7 +363,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         Dim cmbRestrictOutletInDirectStoreIssue As System.Web.UI.HtmlControls.HtmlSelect
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Restrict outlet in Direct Store issue<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         cmbRestrictOutletInDirectStoreIssue = Me.__BuildControlcmbRestrictOutletInDirectStoreIssue
@@ -403,7 +403,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim __item240 As System.Web.UI.WebControls.ListItem = Me.__BuildControl__control240
         Dim __item241 As System.Web.UI.WebControls.ListItem
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__item240)
         __item241 = Me.__BuildControl__control241
@@ -417,7 +417,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         Dim cmbIssueRateIn As System.Web.UI.HtmlControls.HtmlSelect
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Issue Rate In<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         cmbIssueRateIn = Me.__BuildControlcmbIssueRateIn
@@ -478,7 +478,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim __item245 As System.Web.UI.WebControls.ListItem = Me.__BuildControl__control245
         Dim __item246 As System.Web.UI.WebControls.ListItem
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__item245)
         __item246 = Me.__BuildControl__control246
@@ -492,7 +492,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         Dim cmbMarkingRequiredForDirectStoreIssue As System.Web.UI.HtmlControls.HtmlSelect
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Marking Required for Direct Store Issue<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         cmbMarkingRequiredForDirectStoreIssue = Me.__BuildControlcmbMarkingRequiredForDirectStoreIssue
@@ -532,7 +532,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim __item248 As System.Web.UI.WebControls.ListItem = Me.__BuildControl__control248
         Dim __item249 As System.Web.UI.WebControls.ListItem
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__item248)
         __item249 = Me.__BuildControl__control249
@@ -546,7 +546,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         Dim cmbDirectStoreIssue As System.Web.UI.HtmlControls.HtmlSelect
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Direct Store Issue<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         cmbDirectStoreIssue = Me.__BuildControlcmbDirectStoreIssue
@@ -585,7 +585,7 @@ Partial Public Class pharmacystore_storeparameter_aspx
 
         Dim __item251 As System.Web.UI.WebControls.ListItem = Me.__BuildControl__control251
         Dim __item252 As System.Web.UI.WebControls.ListItem
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__item251)
         __item252 = Me.__BuildControl__control252

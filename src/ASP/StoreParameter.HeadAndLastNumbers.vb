@@ -52,7 +52,7 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control2() As HtmlTitle
             Dim __ctrl As HtmlTitle = New HtmlTitle()
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             ' The trailing space inside the title text is kept exactly as written in the markup.
             __parser.AddParsedSubObject(New LiteralControl("Store :: Parameter Settings "))
             Return __ctrl
@@ -116,7 +116,7 @@ Namespace ASP
             ' Five links go in below: the favicon and four stylesheets. They are added in the same
             ' order as the markup so that later stylesheets override earlier ones.
             Dim __ctrl2, __ctrl3, __ctrl4, __ctrl5, __ctrl6 As HtmlLink
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             ' AddParsedSubObject appends children in call order, so the title comes first and the
             ' order of the calls below is the rendered order.
             __parser.AddParsedSubObject(__ctrl1)
@@ -169,7 +169,7 @@ Namespace ASP
             ' style attribute instead, and both give the same 25% column.
             __ctrl.Width = "25%"
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             ' The label is static text inside a literal, not a server control, so its caption
             ' cannot be changed from code.
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""lblPurchaseOrder"">" & vbCrLf & "                                            Purchase Order</label><br />" & vbCrLf & "                                        "))
@@ -197,7 +197,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             __ctrl.Width = "25%"
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""lblPurchase"">" & vbCrLf & "                                            Purchase</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtPurchase()
             __parser.AddParsedSubObject(__ctrl1)
@@ -223,7 +223,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             __ctrl.Width = "25%"
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""lblDamage"">" & vbCrLf & "                                            Damage</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtDamage()
             __parser.AddParsedSubObject(__ctrl1)
@@ -249,7 +249,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             CType(__ctrl, IAttributeAccessor).SetAttribute("style", "width:25%;")
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(" " & vbCrLf & "                                        <label id=""Label1"">" & vbCrLf & "                                            Purchase Claim</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtPurchaseClaim()
             __parser.AddParsedSubObject(__ctrl1)
@@ -298,7 +298,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             CType(__ctrl, IAttributeAccessor).SetAttribute("style", "width:25%;")
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label2"">" & vbCrLf & "                                            GRN</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtGRN()
             __parser.AddParsedSubObject(__ctrl1)
@@ -324,7 +324,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             CType(__ctrl, IAttributeAccessor).SetAttribute("style", "width:25%;")
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label3"">" & vbCrLf & "                                            Store Issue</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtStoreIssue()
             __parser.AddParsedSubObject(__ctrl1)
@@ -352,7 +352,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             CType(__ctrl, IAttributeAccessor).SetAttribute("style", "width:25%;")
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label4"">" & vbCrLf & "                                            Purchase Return</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtPurchaseReturn()
             __parser.AddParsedSubObject(__ctrl1)
@@ -380,7 +380,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             CType(__ctrl, IAttributeAccessor).SetAttribute("style", "width:25%;")
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label5"">" & vbCrLf & "                                            Indent</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtIndent()
             __parser.AddParsedSubObject(__ctrl1)
@@ -455,7 +455,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             __ctrl.Width = "33%"
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label6"">" & vbCrLf & "                                            Expiry Grace Days</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtExpiryGraceDays()
             __parser.AddParsedSubObject(__ctrl1)
@@ -483,7 +483,7 @@ Namespace ASP
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             __ctrl.Width = "33%"
             Dim __ctrl1 As HtmlInputText
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label14"">" & vbCrLf & "                                            Store Expiry</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControltxtStoreExpiry()
             __parser.AddParsedSubObject(__ctrl1)
@@ -501,7 +501,7 @@ Namespace ASP
         Private Function __BuildControl__control27() As HtmlTableCell
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             CType(__ctrl, IAttributeAccessor).SetAttribute("class", "BLT")
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label15"" style=""font-weight: bold;"">" & vbCrLf & "                                            Pharmacy Drug Liscence nos.</label>" & vbCrLf & "                                    "))
             Return __ctrl
         End Function
@@ -560,7 +560,7 @@ Namespace ASP
             CType(__ctrl, IAttributeAccessor).SetAttribute("data-info", "Barcode generation required")
             Dim __ctrl1 As ListItem = Me.__BuildControl__control31()
             Dim __ctrl2 As ListItem
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             __ctrl2 = Me.__BuildControl__control32()
             __parser.AddParsedSubObject(__ctrl2)
@@ -571,7 +571,7 @@ Namespace ASP
         Private Function __BuildControl__control30() As HtmlTableCell
             Dim __ctrl As HtmlTableCell = New HtmlTableCell("td")
             Dim __ctrl1 As HtmlSelect
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+            Dim __parser As IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <label id=""Label7"">" & vbCrLf & "                                            Barcode Generation</label><br />" & vbCrLf & "                                        "))
             __ctrl1 = Me.__BuildControlcmbBarcodeGeneration()
             __parser.AddParsedSubObject(__ctrl1)
